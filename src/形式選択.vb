@@ -62,8 +62,8 @@ Public Class 形式選択
             ' month 0.
             Yhyoji = Val(Mid(datafilename, 4, 4))
             Mhyoji = Val(Mid(datafilename, 9, 2))
-            Dim 新 As New データ選択
-            新.ShowDialog()
+            Dim データ選択画面 As New データ選択
+            データ選択画面.ShowDialog()
             Me.Close()
         ElseIf rlt = DialogResult.Cancel Then
             Me.Show()
@@ -81,8 +81,8 @@ Public Class 形式選択
             ' month 1.
             Yhyoji = Val(Mid(datafilename, 1, 4))
             Mhyoji = Val(Mid(datafilename, 5, 2))
-            Dim 新 As New データ選択
-            新.ShowDialog()
+            Dim データ選択画面 As New データ選択
+            データ選択画面.ShowDialog()
             Me.Close()
         ElseIf rlt = DialogResult.Cancel Then
             Me.Show()
@@ -99,8 +99,8 @@ Public Class 形式選択
             datafilename = Microsoft.VisualBasic.Right(Fname, 10)
             Yhyoji = Val(Mid(datafilename, 1, 4))
             Mhyoji = Val(Mid(datafilename, 5, 2))
-            Dim 新 As New データ選択
-            新.ShowDialog()
+            Dim データ選択画面 As New データ選択
+            データ選択画面.ShowDialog()
             Me.Close()
         ElseIf rlt = DialogResult.Cancel Then
             Me.Show()
