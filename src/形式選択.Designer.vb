@@ -13,10 +13,10 @@ Partial Class 形式選択
         MyBase.Dispose(disposing)
     End Sub
 
-    '｀Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナで必要です。
     Private components As System.ComponentModel.IContainer
 
-    '｀Windows フォーム デザイナを使用して変更できます。  
+    'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
